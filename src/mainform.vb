@@ -395,6 +395,7 @@ Public Class mainForm
         ElseIf rdbRE24.Checked = True Then
             Et = "E24"
         End If
+        lblEWeerst.Text = Et
 
         P3 = Floor(Math.Log10(RX))
         RxX = (RX / (10 ^ P3)) * 100
