@@ -144,16 +144,16 @@ Public Class MainFormTests
     <Fact>
     Public Sub ResistorForALoadRoundsUpOrDownOnE12AndE24()
         f.TabControl1.SelectedTab = f.weerstand
-        For Each geval In {({f.rdbRBoven, f.rdbRE12, "560", "E12"}), ({f.rdbROnder, f.rdbRE12, "470", "E12"}),
-                           ({f.rdbRBoven, f.rdbRE24, "510", "E24"}), ({f.rdbROnder, f.rdbRE24, "470", "E24"})}
+        For Each geval In {({f.rdbRBoven, f.rdbRE12, "560", "E12", Color.Green, Color.Blue}), ({f.rdbROnder, f.rdbRE12, "470", "E12", Color.Yellow, Color.Violet}),
+                           ({f.rdbRBoven, f.rdbRE24, "510", "E24", Color.Green, Color.Brown}), ({f.rdbROnder, f.rdbRE24, "470", "E24", Color.Yellow, Color.Violet})}
             geval(0).Checked = True
             geval(1).Checked = True
             f.Button1.PerformClick()
             Assert.Equal("495", f.txtExacteweerstand.Text)
             Assert.Equal(geval(2), f.txtEafgerondeweerstand.Text)
             Assert.Equal(geval(3), f.lblEWeerst.Text)
-            Assert.Equal(kleurcodeRingEen(CInt(geval(2)(0).ToString())), f.lblRing1.BackColor)
-            Assert.Equal(kleurcodeRingTwee(CInt(geval(2)(1).ToString())), f.lblRing2.BackColor)
+            Assert.Equal(geval(4), f.lblRing1.BackColor)
+            Assert.Equal(geval(5), f.lblRing2.BackColor)
             Assert.Equal(Color.Brown, f.lblRing3.BackColor)
             Assert.Equal(If(geval(3) = "E12", Color.Gold, Color.Red), f.lblRing4.BackColor)
         Next
