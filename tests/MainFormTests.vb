@@ -36,8 +36,11 @@ Public Class MainFormTests
                 End If
             End Sub
         klok.Start()
-        knop.PerformClick()
-        klok.Dispose()
+        Try
+            knop.PerformClick()
+        Finally
+            klok.Dispose()
+        End Try
         Return tekst
     End Function
 
