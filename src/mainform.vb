@@ -66,7 +66,11 @@ Public Class mainForm
         lblWeerstandFout.Visible = False
         ' These implicit string-to-Single conversions follow the current culture, and the designer
         ' defaults such as "2,1" assume a comma decimal separator. An empty box, which the
-        ' TextChanged handlers leave after rejecting input, makes the conversion throw.
+        ' TextChanged handlers leave after rejecting input, would make the conversion throw.
+        If txtSpanning.Text = "" Or txtLedSpanning.Text = "" Or txtLedStroom.Text = "" Or txtAantal.Text = "" Then
+            MessageBox.Show("Vul alle waarden in", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         U = txtSpanning.Text
         UF = txtLedSpanning.Text
         I = txtLedStroom.Text
@@ -218,6 +222,10 @@ Public Class mainForm
         Etien(16) = 8
         Etien(17) = 10
 
+        If txtCVSpannng.Text = "" Or txtCFrequentie.Text = "" Or txtCGSpanning.Text = "" Or txtCGStroom.Text = "" Or txtCRSpanning.Text = "" Then
+            MessageBox.Show("Vul alle waarden in", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         U = txtCVSpannng.Text
         F = txtCFrequentie.Text
         UG = txtCGSpanning.Text
@@ -383,6 +391,10 @@ Public Class mainForm
         Dim uw As Byte = 0
         Dim AF As Byte = 0
 
+        If txtRVSpanning.Text = "" Or txtRBSpanning.Text = "" Or txtRBStroom.Text = "" Then
+            MessageBox.Show("Vul alle waarden in", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         U = txtRVSpanning.Text
         Up = txtRBSpanning.Text
         I = txtRBStroom.Text

@@ -90,6 +90,8 @@ Public Class MainFormTests
         Assert.Equal("Te kleine voedingsspanning", KlikMetMelding(f.bntBereken))
         Led("12", "0")
         Assert.Equal("Aantal leds kan niet minder dan 1 zijn", KlikMetMelding(f.bntBereken))
+        Led("", "1")
+        Assert.Equal("Vul alle waarden in", KlikMetMelding(f.bntBereken))
         Assert.False(f.LedvoorschakelR.Visible)
         Assert.Equal(368, f.Width)
     End Sub
@@ -116,6 +118,8 @@ Public Class MainFormTests
         Assert.True(f.VoorschakelC.Visible)
         Assert.False(f.LedvoorschakelR.Visible)
         Assert.Equal(666, f.Width)
+        f.txtCFrequentie.Text = ""
+        Assert.Equal("Vul alle waarden in", KlikMetMelding(f.bntCBereken))
     End Sub
 
     <Fact>
@@ -162,6 +166,8 @@ Public Class MainFormTests
         Next
         Assert.True(f.LedvoorschakelR.Visible)
         Assert.Equal(666, f.Width)
+        f.txtRBStroom.Text = ""
+        Assert.Equal("Vul alle waarden in", KlikMetMelding(f.Button1))
     End Sub
 
     <Fact>
