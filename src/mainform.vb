@@ -48,7 +48,7 @@ Public Class mainForm
         Dim U As Single = 0
         Dim UF As Single = 0
         Dim I As Single = 0
-        Dim aantal As Byte = 0
+        Dim aantal As Integer = 0
         Dim uw As Byte = 0
         Dim RX As Single = 0
         Dim IX As Single = 0
@@ -74,10 +74,15 @@ Public Class mainForm
         U = txtSpanning.Text
         UF = txtLedSpanning.Text
         I = txtLedStroom.Text
-        ' Assigning to a Byte rounds the count and throws OverflowException outside 0 to 255.
+        If I <= 0 Then
+            MessageBox.Show("Te kleine stroom", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+        ' Assigning to an Integer rounds the count; a count below 1 is rejected below.
         aantal = CSng(txtAantal.Text)
 
-        If U < UF * aantal Then
+        ' A supply equal to the LED voltages leaves no voltage for the resistor.
+        If U <= UF * aantal Then
             MessageBox.Show("Te kleine voedingsspanning", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
 
