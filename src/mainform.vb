@@ -403,6 +403,14 @@ Public Class mainForm
         U = txtRVSpanning.Text
         Up = txtRBSpanning.Text
         I = txtRBStroom.Text
+        If I <= 0 Then
+            MessageBox.Show("Te kleine stroom", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+        If U <= Up Then
+            MessageBox.Show("Te kleine voedingsspanning", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
 
         RX = (U - Up) / (I / 1000)
         PX = ((U - Up) * (I / 1000))

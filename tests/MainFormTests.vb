@@ -172,6 +172,10 @@ Public Class MainFormTests
         Next
         Assert.True(f.LedvoorschakelR.Visible)
         Assert.Equal(666, f.Width)
+        f.txtRVSpanning.Text = f.txtRBSpanning.Text
+        Assert.Equal("Te kleine voedingsspanning", KlikMetMelding(f.Button1))
+        f.txtRBStroom.Text = "0"
+        Assert.Equal("Te kleine stroom", KlikMetMelding(f.Button1))
         f.txtRBStroom.Text = ""
         Assert.Equal("Vul alle waarden in", KlikMetMelding(f.Button1))
     End Sub
