@@ -396,6 +396,7 @@ Public Class mainForm
         Dim uw As Byte = 0
         Dim AF As Byte = 0
 
+        lblWeerstandFout.Visible = False
         If txtRVSpanning.Text = "" Or txtRBSpanning.Text = "" Or txtRBStroom.Text = "" Then
             MessageBox.Show("Vul alle waarden in", "Fout", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -473,7 +474,9 @@ Public Class mainForm
 
         VoorschakelC.Visible = False
         LedvoorschakelR.Visible = True
-        PicSchemaR.Image = My.Resources.Rdrop 'RV en RB kunnen een grote range hebben daarom verschijnt er geen schema.
+        PicSchemaR.Image = My.Resources.Rdrop 'RV en RB kunnen een grote range hebben daarom verschijnt hier alleen het algemene schema Rdrop.
+        PicSchemaR.Visible = True
+        lblGeenschema.Visible = False
         Me.Width = 666
     End Sub
 #End Region
