@@ -191,8 +191,8 @@ Public Class mainForm
         Dim IG As Single = 0
         Dim UR As Single = 0
         Dim PR As Single = 0
+        Dim UC As Single = 0
         Dim XC As Single = 0
-        Dim IC As Single = 0
         Dim Cw As Int16 = 0
         Dim Cwaarde As Double = 0
         Dim RA As Single = 0
@@ -252,14 +252,14 @@ Public Class mainForm
         PR = (UR * IG)
 
         'Condensator
-        XC = (Math.Sqrt(U * U - (UG + UR) * (UG + UR)))
-        ' XC above holds the capacitor voltage, taken as 90 degrees out of phase with the
+        UC = (Math.Sqrt(U * U - (UG + UR) * (UG + UR)))
+        ' UC above holds the capacitor voltage, taken as 90 degrees out of phase with the
         ' resistive drops UG + UR. With the defaults, sqrt(230² - 58²) ≈ 222.6 V. If UG + UR
-        ' exceeds U, the root is NaN. IC is the capacitor impedance in ohm: 222.6 / 0.02 ≈ 11,130
+        ' exceeds U, the root is NaN. XC is the capacitor impedance in ohm: 222.6 / 0.02 ≈ 11,130
         ' ohm.
-        IC = (XC / IG)
+        XC = (UC / IG)
         ' The factor 1000000 gives microfarad: 1 / (2π · 50 · 11,130) ≈ 0.286 µF.
-        Cwaarde = (1 / (2 * Math.PI * F * IC)) * 1000000
+        Cwaarde = (1 / (2 * Math.PI * F * XC)) * 1000000
 
         'waarden condensator
         macht10 = Floor(Math.Log10(Cwaarde))
@@ -360,8 +360,8 @@ Public Class mainForm
 
         txtCSerieR.Text = RA.ToString
         txtCVermogenR.Text = PR.ToString
-        txtCSpanning.Text = XC.ToString
-        txtCImpedantie.Text = IC.ToString
+        txtCSpanning.Text = UC.ToString
+        txtCImpedantie.Text = XC.ToString
         txtCWaarde.Text = Cwaarde.ToString
         txtCWerkspanning.Text = Cw.ToString
         txtCBEstWerkU.Text = Wb.ToString
