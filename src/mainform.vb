@@ -384,7 +384,7 @@ Public Class mainForm
         Dim RX As Single = 0
         Dim PX As Single = 0
         Dim Et As String = "E12"
-        Dim P3 As Single = 0
+        Dim P2 As Single = 0
         Dim Rich As Single = 0
         Dim IX As Single = 0
         Dim Rm As Single = 0
@@ -423,8 +423,8 @@ Public Class mainForm
         End If
         lblEWeerst.Text = Et
 
-        P3 = Floor(Math.Log10(RX))
-        RxX = (RX / (10 ^ P3)) * 100
+        P2 = Floor(Math.Log10(RX))
+        RxX = (RX / (10 ^ P2)) * 100
 
         ' Boven selects eWeerstandE12/E24 and Onder the OE variants. Both feed the same decade
         ' split and colour-ring steps as the LED path.
@@ -446,14 +446,14 @@ Public Class mainForm
             End If
         End If
 
-        Rm = ((Rich * 10 ^ P3) / 10)
+        Rm = ((Rich * 10 ^ P2) / 10)
         IX = ((U - Up) / Rm)
         eW = ((U - Up) * (IX))
         Pw = WaardeVermogenWeerstand(eW)
 
         ma = Floor(Rich / 10)
         uw = Rich - ma * 10
-        AF = P3 + 2
+        AF = P2 + 2
 
         lblRing1.BackColor = kleurcodeRingEen(ma)
         lblRing2.BackColor = kleurcodeRingTwee(uw)
