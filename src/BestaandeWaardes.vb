@@ -332,7 +332,7 @@ Module BestaandeWaardes
                 Return 100
         End Select
         ' This line is reached only when no case matched, which means a negative value or one
-        ' above 100. The function's own name then still holds its default, so the result is 0.
-        Return WaardeVermogenWeerstand
+        ' above 100.
+        Return 0
     End Function
 End Module
